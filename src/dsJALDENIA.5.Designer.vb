@@ -10,6 +10,110 @@ Partial Public Class dsJALDENIA
         Private tableFamilySearch As FamilySearchDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableFamilySearch = CType(Me.Table,FamilySearchDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ParticipantID() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilySearch.ParticipantIDColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ParticipantID' in table 'FamilySearch' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilySearch.ParticipantIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FamilyID() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilySearch.FamilyIDColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FamilyID' in table 'FamilySearch' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilySearch.FamilyIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ParticipantName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilySearch.ParticipantNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ParticipantName' in table 'FamilySearch' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilySearch.ParticipantNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HeadOfHouseholdName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilySearch.HeadOfHouseholdNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HeadOfHouseholdName' in table 'FamilySearch' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilySearch.HeadOfHouseholdNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PartDOB() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilySearch.PartDOBColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PartDOB' in table 'FamilySearch' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilySearch.PartDOBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HoHDOB() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilySearch.HoHDOBColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoHDOB' in table 'FamilySearch' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilySearch.HoHDOBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property pDOB() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilySearch.pDOBColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'pDOB' in table 'FamilySearch' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilySearch.pDOBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property hDOB() As String
             Get
                 Try 

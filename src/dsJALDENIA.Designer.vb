@@ -425,6 +425,20 @@ Partial Public Class dsJALDENIA
         Return type
     End Function
     
+    Public Delegate Sub FamilySearchRowChangeEventHandler(ByVal sender As Object, ByVal e As FamilySearchRowChangeEvent)
+    
+    Public Delegate Sub InteractionDetailsRowChangeEventHandler(ByVal sender As Object, ByVal e As InteractionDetailsRowChangeEvent)
+    
+    Public Delegate Sub DetailDisplayRowChangeEventHandler(ByVal sender As Object, ByVal e As DetailDisplayRowChangeEvent)
+    
+    Public Delegate Sub DetailMapsRowChangeEventHandler(ByVal sender As Object, ByVal e As DetailMapsRowChangeEvent)
+    
+    Public Delegate Sub CatSubcatRowChangeEventHandler(ByVal sender As Object, ByVal e As CatSubcatRowChangeEvent)
+    
+    Public Delegate Sub ReplacementDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As ReplacementDetailRowChangeEvent)
+    
+    Public Delegate Sub ScheduleRowChangeEventHandler(ByVal sender As Object, ByVal e As ScheduleRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
