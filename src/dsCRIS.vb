@@ -697,19 +697,24 @@ Partial Public Class dsCRIS
 
         ' A write attempt is made immediately and again without pause, until two seconds after
         ' this point. A file held open by another process is only retried inside this window;
-        ' after it, the loop ends without writing.
+        ' after it, the loop ends without writing and the failure is logged.
         startTime = DateAdd(DateInterval.Second, 2, Now)
+        Dim written As Boolean = False
+        Dim lockError As Exception = Nothing
         While Now < startTime
             Try
                 ds.WriteXml(xmlFileInfo.FullName)
+                written = True
             Catch ex As Exception
-                ' Only an exception whose message equals this exact text counts as a lock by
+                ' Only an exception reporting a sharing violation counts as a lock by
                 ' another process and is retried. Any other exception is logged once and ends the
                 ' loop.
-                If Not ex.Message = "The process cannot access the file '" & xmlFileInfo.FullName & "' because it is being used by another process." Then
+                If Not IsSharingViolation(ex) Then
                     elt.Write("Failure writing xml file " & xmlFileInfo.FullName & vbCrLf & ex.ToString, EventLogEntryType.Error, SYRIREX.SYRIREXTypes.errSourceCode.DEBUG)
+                    lockError = Nothing
                     Exit While
                 End If
+                lockError = ex
                 Continue While
 
             End Try
@@ -717,7 +722,17 @@ Partial Public Class dsCRIS
             ' loop.
             Exit While
         End While
+        If Not written AndAlso lockError IsNot Nothing Then
+            elt.Write("Failure writing xml file " & xmlFileInfo.FullName & vbCrLf & lockError.ToString, EventLogEntryType.Error, SYRIREX.SYRIREXTypes.errSourceCode.DEBUG)
+        End If
+        Return written
 
+    End Function
+
+    ' A file held open by another process raises an IOException whose HResult carries
+    ' ERROR_SHARING_VIOLATION (32) on Windows and the errno EWOULDBLOCK (11) on Linux.
+    Private Shared Function IsSharingViolation(ByVal ex As Exception) As Boolean
+        Return TypeOf ex Is System.IO.IOException AndAlso (ex.HResult And &HFFFF) = If(OperatingSystem.IsWindows(), 32, 11)
     End Function
 
 
@@ -738,20 +753,29 @@ Partial Public Class dsCRIS
 
         ds.Merge(ds1)
         startTime = DateAdd(DateInterval.Second, 2, Now)
+        Dim written As Boolean = False
+        Dim lockError As Exception = Nothing
         While Now < startTime
 
             Try
                 ds.WriteXml(xmlFileInfo.FullName)
+                written = True
             Catch ex As Exception
-                If Not ex.Message = "The process cannot access the file '" & xmlFileInfo.FullName & "' because it is being used by another process." Then
+                If Not IsSharingViolation(ex) Then
                     elt.Write("Failure writing xml file " & xmlFileInfo.FullName & vbCrLf & ex.ToString, EventLogEntryType.Error, SYRIREX.SYRIREXTypes.errSourceCode.DEBUG)
+                    lockError = Nothing
                     Exit While
                 End If
+                lockError = ex
                 Continue While
 
             End Try
             Exit While
         End While
+        If Not written AndAlso lockError IsNot Nothing Then
+            elt.Write("Failure writing xml file " & xmlFileInfo.FullName & vbCrLf & lockError.ToString, EventLogEntryType.Error, SYRIREX.SYRIREXTypes.errSourceCode.DEBUG)
+        End If
+        Return written
 
     End Function
     
