@@ -28,8 +28,8 @@ Public Class CrisFileTests
 
     <Fact>
     Public Sub RowsWrittenByTwoInstancesComeBackInDateOrder()
-        Call New dsCRIS(file).WriteXml(Interactions(20, 11))
-        Call New dsCRIS(file).WriteXml(Interactions(5))
+        Assert.True(New dsCRIS(file).WriteXml(Interactions(20, 11)))
+        Assert.True(New dsCRIS(file).WriteXml(Interactions(5)))
 
         Dim ds1 As New dsCRIS()
         Assert.NotNull(New dsCRIS(file).ReadXml(ds1))
@@ -86,7 +86,7 @@ Public Class CrisFileTests
         Dim bound As New dsCRIS(file)
         bound.WriteXml(Interactions(6))
 
-        bound.OverWriteXML(Interactions(1))
+        Assert.True(bound.OverWriteXML(Interactions(1)))
 
         Dim back As New dsCRIS()
         bound.ReadXml(back)
@@ -114,10 +114,28 @@ Public Class CrisFileTests
         Dim bound As New dsCRIS(New FileInfo(missing))
         Assert.True(LogLines().Count(Function(l) l.Contains(vbTab & "Information" & vbTab)) > before)
 
-        bound.WriteXml(Interactions(1))
+        Assert.False(bound.WriteXml(Interactions(1)))
 
         Assert.Contains(LogLines(), Function(l) l.Contains(vbTab & "Error" & vbTab) AndAlso l.Contains(missing))
         Assert.False(System.IO.File.Exists(missing))
+    End Sub
+
+    <Fact>
+    Public Sub AWriteRetriesALockedFileForTwoSecondsThenLogsTheFailure()
+        Dim log As String = Path.Combine(Path.GetTempPath(), "SYRIREXLog.log")
+        Dim bound As New dsCRIS(file)
+        Using held As New FileStream(file.FullName, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+            Assert.False(bound.WriteXml(Interactions(1), True))
+        End Using
+        Assert.Contains(System.IO.File.ReadAllLines(log), Function(l) l.Contains(vbTab & "Error" & vbTab) AndAlso l.Contains(file.FullName))
+
+        Dim released As New FileStream(file.FullName, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        Dim release As Task = Task.Delay(300).ContinueWith(Sub(t) released.Dispose())
+        Assert.True(bound.WriteXml(Interactions(2), True))
+        release.Wait()
+        Dim back As New dsCRIS()
+        bound.ReadXml(back)
+        Assert.Equal({2}, Days(back))
     End Sub
 
 End Class
