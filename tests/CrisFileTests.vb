@@ -1,4 +1,4 @@
-' dsCRIS bound to an XML file (job 1 of JOBS.md) and the rules its file binding rests on.
+' dsCRIS bound to an XML file, and the rules its file binding rests on.
 Public Class CrisFileTests
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-' Jobs 2 to 10 of JOBS.md: the typed tables, their keys, defaults, relations and nullable columns.
+' The typed tables, their keys, defaults, relations and nullable columns.
 Public Class DataSetTests
 
     Private Shared ReadOnly day As New Date(2024, 3, 1)

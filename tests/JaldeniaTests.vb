@@ -1,4 +1,4 @@
-' Job 6 of JOBS.md: the client screens' data in dsJALDENIA.
+' The client screens' data in dsJALDENIA.
 Public Class JaldeniaTests
 
     <Fact>

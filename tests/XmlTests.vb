@@ -1,4 +1,4 @@
-' Job 11 of JOBS.md: every DataSet written and read as XML, through XmlSerializer, and cloned.
+' Every DataSet written and read as XML, through XmlSerializer, and cloned.
 Public Class XmlTests
 
     Public Shared ReadOnly Property DataSets As TheoryData(Of Type)
